@@ -149,13 +149,13 @@ Public Class Weather_Model_Viewer
 
     End Sub
 
-    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
+    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
 
         ToolStripStatusLabel1.Text = "Model Loaded"
 
     End Sub
 
-    Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs)
+    Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser1.ProgressChanged
         ToolStripProgressBar1.Maximum = CInt(e.MaximumProgress)
         ToolStripProgressBar1.Value = CInt(e.CurrentProgress)
     End Sub
@@ -299,9 +299,8 @@ Public Class Weather_Model_Viewer
         Dim alertcount As Integer = alertitems.Count
         lblCount.Text = alertcount
         If alertcount <> 0 Then
-            ' alertcount1 holds the highest alert count seen so far and is never lowered, so sound
-            ' and balloon fire only when the count goes above that peak. For example, counts of 2,
-            ' then 1, then 2 notify only once.
+            ' alertcount1 holds the count of the previous refresh, so sound and balloon fire
+            ' whenever the count rises: counts of 2, then 1, then 2 notify twice.
             If alertcount > alertcount1 Then
 
                 If My.Settings.Noise = True Then
@@ -318,7 +317,6 @@ Public Class Weather_Model_Viewer
                     trayIcon.ShowBalloonTip(5000)
 
                 End If
-                alertcount1 = alertcount
             End If
             For it As Integer = 0 To alertcount - 1
                 alertTxtB.AppendText("Alerts #" & it + 1 & vbCrLf)
@@ -333,6 +331,7 @@ Public Class Weather_Model_Viewer
                 alertTxtB.AppendText(vbCrLf)
             Next
         End If
+        alertcount1 = alertcount
         Me.Cursor = Cursors.Arrow
     End Sub
 
