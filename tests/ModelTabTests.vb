@@ -89,9 +89,11 @@ Public Class ModelTabTests
     End Sub
 
     <Fact>
-    Public Sub Close_ClosesTheWindow()
+    Public Sub Close_ClosesTheWindowAndRemovesTheTrayIcon()
         Dim form = Open()
+        Assert.True(form.trayIcon.Visible)
         form.CloseToolStripMenuItem.PerformClick()
         Assert.True(form.IsDisposed)
+        Assert.Null(form.trayIcon.Icon)
     End Sub
 End Class
