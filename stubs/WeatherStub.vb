@@ -44,10 +44,10 @@ Public Module WeatherStub
     ''' <summary>The document for one of the four requests of update(), or Nothing for a picture.</summary>
     Private Function Answer(ByVal path As String, ByVal query As String) As XElement
         Dim locations = XElement.Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "locations.xml")).<location>
-        Dim place = locations.FirstOrDefault(Function(l) l.@zip = query)
+        Dim place = locations.Where(Function(l) l.@zip = query)
         Select Case path
             Case "/auto/wui/geo/GeoLookupXML/index.xml"
-                If place Is Nothing Then Return <location/>
+                If Not place.Any() Then Return <location/>
                 ' update() reads the camera by child position: its place at 11, its city at 12
                 ' and its picture at 22. The other positions are spare.
                 Dim camData = place.<cam>.FirstOrDefault()
@@ -93,9 +93,9 @@ Public Module WeatherStub
                        </current_observation>
             Case "/auto/wui/geo/ForecastXML/index.xml"
                 ' update() asks by the "City,State" text it shows; forecastday child 2 is the title.
-                place = locations.First(Function(l) l.@city & "," & l.@state = query)
+                Dim days = locations.First(Function(l) l.@city & "," & l.@state = query).<day>
                 Return <forecast>
-                           <%= From d In place.<day> Select
+                           <%= From d In days Select
                                <forecastday>
                                    <period><%= d.@period %></period>
                                    <icon><%= d.@icon %></icon>
@@ -106,7 +106,7 @@ Public Module WeatherStub
             Case "/auto/wui/geo/AlertsXML/index.xml"
                 ' update() reads AlertItem children 1 to 4.
                 Return <alerts>
-                           <%= From a In locations.Where(Function(l) l.@zip = query).<alert> Select
+                           <%= From a In place.<alert> Select
                                <AlertItem>
                                    <type><%= a.@type %></type>
                                    <description><%= a.@description %></description>
