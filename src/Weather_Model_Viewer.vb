@@ -14,8 +14,9 @@ Public Class Weather_Model_Viewer
             Panel3.Visible = True
         End If
         ' This runs on both check and uncheck, and the list is cleared before it is filled so
-        ' repeated events never duplicate hours.
+        ' repeated events never duplicate hours; Go then waits for an hour to be picked again.
         mdlCb.Items.Clear()
+        goBtn.Enabled = False
         Dim x As Integer = 0
         ' Forecast hours go in steps of 6 up to 180, then steps of 12 up to 384, padded to three
         ' digits, for example 0 → "000", 66 → "066", 192 → "192".
@@ -45,6 +46,7 @@ Public Class Weather_Model_Viewer
             i8Radio.Enabled = True
         End If
         mdlCb.Items.Clear()
+        goBtn.Enabled = False
         Dim x As Integer = 0
         ' NAM hours stop at 84, so only the 6-hour step is ever used, giving "000" to "084".
         While x <= 84
@@ -96,8 +98,8 @@ Public Class Weather_Model_Viewer
     End Sub
 
     Private Sub mdlCb_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mdlCb.SelectedIndexChanged
-
-        goBtn.Enabled = True
+        ' GFS also needs Surface or Upper Air for its image type.
+        goBtn.Enabled = namRadio.Checked Or surfaceRadio.Checked Or uppRadio.Checked
     End Sub
 
     Private Sub goBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles goBtn.Click
@@ -211,6 +213,7 @@ Public Class Weather_Model_Viewer
         o6Radio.Enabled = True
         l2Radio.Enabled = True
         i8Radio.Enabled = True
+        goBtn.Enabled = mdlCb.SelectedIndex <> -1
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles surfaceRadio.CheckedChanged
@@ -218,6 +221,7 @@ Public Class Weather_Model_Viewer
         o6Radio.Enabled = True
         l2Radio.Enabled = True
         i8Radio.Enabled = True
+        goBtn.Enabled = mdlCb.SelectedIndex <> -1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zipBtn.Click
@@ -227,111 +231,116 @@ Public Class Weather_Model_Viewer
     End Sub
     ''' <summary>
     ''' Refreshes the observations, forecast and alerts tabs for the ZIP in zipTxt. Alert text is
-    ''' appended, so each caller clears alertTxtB first or the listing would repeat.
+    ''' appended, so each caller clears alertTxtB first or the listing would repeat. A lookup that
+    ''' fails says so in cityLbl.
     ''' </summary>
     Private Sub update()
 
         Me.Cursor = Cursors.WaitCursor
-        ' The images and camera label are cleared first so a failed or partial lookup does not
-        ' leave the previous location's pictures on screen.
-        PictureBox1.ImageLocation = ""
-        camcityLbl.Text = ""
-        radarPic.ImageLocation = ""
-        If zipTxt.Text.Length = 5 Then
-            Dim locDoc As New XmlDocument
-            locDoc.Load("http://api.wunderground.com/auto/wui/geo/GeoLookupXML/index.xml?query=" & zipTxt.Text)
-            Dim cities As XmlNodeList = locDoc.GetElementsByTagName("city")
-            If cities.Count <> 0 Then
-                cityLbl.Text = cities(0).InnerText & "," & locDoc.GetElementsByTagName("state")(0).InnerText
+        Try
+            ' The images and camera label are cleared first so a failed or partial lookup does not
+            ' leave the previous location's pictures on screen.
+            PictureBox1.ImageLocation = ""
+            camcityLbl.Text = ""
+            radarPic.ImageLocation = ""
+            If zipTxt.Text.Length = 5 Then
+                Dim locDoc As New XmlDocument
+                locDoc.Load("http://api.wunderground.com/auto/wui/geo/GeoLookupXML/index.xml?query=" & zipTxt.Text)
+                Dim cities As XmlNodeList = locDoc.GetElementsByTagName("city")
+                If cities.Count <> 0 Then
+                    cityLbl.Text = cities(0).InnerText & "," & locDoc.GetElementsByTagName("state")(0).InnerText
 
-            Else
-                cityLbl.Text = "Could Not Find Zip Code"
-            End If
-
-            Dim cams As XmlNodeList = locDoc.GetElementsByTagName("cam")
-            If cams.Count <> 0 Then
-                ' The camera fields are read by child position (11, 12 and 22), not by name, so
-                ' any change in the order of elements in the feed shifts what is shown.
-                camcityLbl.Text = cams(0).ChildNodes(11).InnerText & " " & cams(0).ChildNodes(12).InnerText
-                Dim camUrl As String = cams(0).ChildNodes(22).InnerText
-                PictureBox1.ImageLocation = camUrl
-            Else
-                camcityLbl.Text = "There is No camera for this location"
-            End If
-            Dim radar As XmlNodeList = locDoc.GetElementsByTagName("radar")
-            If radar.Count <> 0 Then
-                Dim radarUrl As String = radar(0).ChildNodes(0).InnerText
-                radarPic.ImageLocation = radarUrl
-            End If
-            cities = locDoc.GetElementsByTagName("airport")
-            If cities.Count <> 0 Then
-                Dim icao As String
-                ' The airport's identifier is the query for the current observations that follow.
-                icao = cities(0).ChildNodes(0).ChildNodes(3).InnerText
-                airportctyLBL.Text = cities(0).ChildNodes(0).ChildNodes(0).InnerText & " " & cities(0).ChildNodes(0).ChildNodes(1).InnerText
-
-                ' Load replaces the whole document, so every value from the previous response must
-                ' be read before this line.
-                locDoc.Load("http://api.wunderground.com/auto/wui/geo/WXCurrentObXML/index.xml?query=" & icao)
-                tmplbl.Text = "Current Temp: " & locDoc.GetElementsByTagName("temperature_string")(0).InnerXml
-                humidlbl.Text = "Humidity: " & locDoc.GetElementsByTagName("relative_humidity")(0).InnerText
-                pressLBL.Text = "Pressure: " & locDoc.GetElementsByTagName("pressure_string")(0).InnerText
-                lblWind.Text = "Wind: " & locDoc.GetElementsByTagName("wind_string")(0).InnerText
-                dewLBL.Text = "Dew Point: " & locDoc.GetElementsByTagName("dewpoint_string")(0).InnerText
-                updatelbl.Text = locDoc.GetElementsByTagName("observation_time")(0).InnerText
-                PictureBox2.ImageLocation = locDoc.GetElementsByTagName("icon_url_base")(0).InnerText & locDoc.GetElementsByTagName("icon")(0).InnerText & locDoc.GetElementsByTagName("icon_url_name")(0).InnerText
-
-                ' The forecast is looked up by the "City,State" text written to cityLbl earlier in
-                ' this method, so that assignment must stay before this call.
-                locDoc.Load("http://api.wunderground.com/auto/wui/geo/ForecastXML/index.xml?query=" & cityLbl.Text)
-                fcttodLbl.Text = locDoc.GetElementsByTagName("forecastday")(0).ChildNodes(2).InnerText
-                tdfctTB.Text = locDoc.GetElementsByTagName("fcttext")(0).InnerText
-
-                tdfctPB.ImageLocation = "http://icons.wunderground.com/graphics/conds/" & locDoc.GetElementsByTagName("icon")(0).InnerText & ".gif"
-                tomfctlbl.Text = locDoc.GetElementsByTagName("forecastday")(1).ChildNodes(2).InnerText
-                tomTB.Text = locDoc.GetElementsByTagName("fcttext")(1).InnerText
-                tomPB.ImageLocation = "http://icons.wunderground.com/graphics/conds/" & locDoc.GetElementsByTagName("icon")(1).InnerText & ".gif"
-            End If
-        End If
-        Dim alertDoc As New XmlDocument
-        alertDoc.Load("http://api.wunderground.com/auto/wui/geo/AlertsXML/index.xml?query=" & zipTxt.Text)
-        Dim alertitems As XmlNodeList = alertDoc.GetElementsByTagName("AlertItem")
-        Dim alertcount As Integer = alertitems.Count
-        lblCount.Text = alertcount
-        If alertcount <> 0 Then
-            ' alertcount1 holds the count of the previous refresh, so sound and balloon fire
-            ' whenever the count rises: counts of 2, then 1, then 2 notify twice.
-            If alertcount > alertcount1 Then
-
-                If My.Settings.Noise = True Then
-                    Dim mysnd As New System.Media.SoundPlayer
-                    mysnd.SoundLocation = "blip.wav"
-                    mysnd.Load()
-                    mysnd.Play()
-
+                Else
+                    cityLbl.Text = "Could Not Find Zip Code"
                 End If
-                If My.Settings.Balloon = True Then
-                    trayIcon.BalloonTipText = "There is a new weather alert"
-                    trayIcon.BalloonTipTitle = "NEW ALERT"
-                    ' The balloon timeout is in milliseconds, so 5000 is five seconds.
-                    trayIcon.ShowBalloonTip(5000)
 
+                Dim cams As XmlNodeList = locDoc.GetElementsByTagName("cam")
+                If cams.Count <> 0 Then
+                    ' The camera fields are read by child position (11, 12 and 22), not by name, so
+                    ' any change in the order of elements in the feed shifts what is shown.
+                    camcityLbl.Text = cams(0).ChildNodes(11).InnerText & " " & cams(0).ChildNodes(12).InnerText
+                    Dim camUrl As String = cams(0).ChildNodes(22).InnerText
+                    PictureBox1.ImageLocation = camUrl
+                Else
+                    camcityLbl.Text = "There is No camera for this location"
+                End If
+                Dim radar As XmlNodeList = locDoc.GetElementsByTagName("radar")
+                If radar.Count <> 0 Then
+                    Dim radarUrl As String = radar(0).ChildNodes(0).InnerText
+                    radarPic.ImageLocation = radarUrl
+                End If
+                cities = locDoc.GetElementsByTagName("airport")
+                If cities.Count <> 0 Then
+                    Dim icao As String
+                    ' The airport's identifier is the query for the current observations that follow.
+                    icao = cities(0).ChildNodes(0).ChildNodes(3).InnerText
+                    airportctyLBL.Text = cities(0).ChildNodes(0).ChildNodes(0).InnerText & " " & cities(0).ChildNodes(0).ChildNodes(1).InnerText
+
+                    ' Load replaces the whole document, so every value from the previous response must
+                    ' be read before this line.
+                    locDoc.Load("http://api.wunderground.com/auto/wui/geo/WXCurrentObXML/index.xml?query=" & icao)
+                    tmplbl.Text = "Current Temp: " & locDoc.GetElementsByTagName("temperature_string")(0).InnerXml
+                    humidlbl.Text = "Humidity: " & locDoc.GetElementsByTagName("relative_humidity")(0).InnerText
+                    pressLBL.Text = "Pressure: " & locDoc.GetElementsByTagName("pressure_string")(0).InnerText
+                    lblWind.Text = "Wind: " & locDoc.GetElementsByTagName("wind_string")(0).InnerText
+                    dewLBL.Text = "Dew Point: " & locDoc.GetElementsByTagName("dewpoint_string")(0).InnerText
+                    updatelbl.Text = locDoc.GetElementsByTagName("observation_time")(0).InnerText
+                    PictureBox2.ImageLocation = locDoc.GetElementsByTagName("icon_url_base")(0).InnerText & locDoc.GetElementsByTagName("icon")(0).InnerText & locDoc.GetElementsByTagName("icon_url_name")(0).InnerText
+
+                    ' The forecast is looked up by the "City,State" text written to cityLbl earlier in
+                    ' this method, so that assignment must stay before this call.
+                    locDoc.Load("http://api.wunderground.com/auto/wui/geo/ForecastXML/index.xml?query=" & cityLbl.Text)
+                    fcttodLbl.Text = locDoc.GetElementsByTagName("forecastday")(0).ChildNodes(2).InnerText
+                    tdfctTB.Text = locDoc.GetElementsByTagName("fcttext")(0).InnerText
+
+                    tdfctPB.ImageLocation = "http://icons.wunderground.com/graphics/conds/" & locDoc.GetElementsByTagName("icon")(0).InnerText & ".gif"
+                    tomfctlbl.Text = locDoc.GetElementsByTagName("forecastday")(1).ChildNodes(2).InnerText
+                    tomTB.Text = locDoc.GetElementsByTagName("fcttext")(1).InnerText
+                    tomPB.ImageLocation = "http://icons.wunderground.com/graphics/conds/" & locDoc.GetElementsByTagName("icon")(1).InnerText & ".gif"
                 End If
             End If
-            For it As Integer = 0 To alertcount - 1
-                alertTxtB.AppendText("Alerts #" & it + 1 & vbCrLf)
-                alertTxtB.AppendText("Description: " & alertitems(it).ChildNodes(1).InnerText & vbCrLf)
-                alertTxtB.AppendText(vbCrLf)
-                alertTxtB.AppendText("Start: " & alertitems(it).ChildNodes(2).InnerText & vbCrLf)
-                alertTxtB.AppendText("End: " & alertitems(it).ChildNodes(3).InnerText & vbCrLf)
-                alertTxtB.AppendText(vbCrLf)
-                alertTxtB.AppendText(alertitems(it).ChildNodes(4).InnerText & vbCrLf)
-                alertTxtB.AppendText(vbCrLf)
-                alertTxtB.AppendText(vbCrLf)
-                alertTxtB.AppendText(vbCrLf)
-            Next
-        End If
-        alertcount1 = alertcount
+            Dim alertDoc As New XmlDocument
+            alertDoc.Load("http://api.wunderground.com/auto/wui/geo/AlertsXML/index.xml?query=" & zipTxt.Text)
+            Dim alertitems As XmlNodeList = alertDoc.GetElementsByTagName("AlertItem")
+            Dim alertcount As Integer = alertitems.Count
+            lblCount.Text = alertcount
+            If alertcount <> 0 Then
+                ' alertcount1 holds the count of the previous refresh, so sound and balloon fire
+                ' whenever the count rises: counts of 2, then 1, then 2 notify twice.
+                If alertcount > alertcount1 Then
+
+                    If My.Settings.Noise = True Then
+                        Dim mysnd As New System.Media.SoundPlayer
+                        mysnd.SoundLocation = "blip.wav"
+                        mysnd.Load()
+                        mysnd.Play()
+
+                    End If
+                    If My.Settings.Balloon = True Then
+                        trayIcon.BalloonTipText = "There is a new weather alert"
+                        trayIcon.BalloonTipTitle = "NEW ALERT"
+                        ' The balloon timeout is in milliseconds, so 5000 is five seconds.
+                        trayIcon.ShowBalloonTip(5000)
+
+                    End If
+                End If
+                For it As Integer = 0 To alertcount - 1
+                    alertTxtB.AppendText("Alerts #" & it + 1 & vbCrLf)
+                    alertTxtB.AppendText("Description: " & alertitems(it).ChildNodes(1).InnerText & vbCrLf)
+                    alertTxtB.AppendText(vbCrLf)
+                    alertTxtB.AppendText("Start: " & alertitems(it).ChildNodes(2).InnerText & vbCrLf)
+                    alertTxtB.AppendText("End: " & alertitems(it).ChildNodes(3).InnerText & vbCrLf)
+                    alertTxtB.AppendText(vbCrLf)
+                    alertTxtB.AppendText(alertitems(it).ChildNodes(4).InnerText & vbCrLf)
+                    alertTxtB.AppendText(vbCrLf)
+                    alertTxtB.AppendText(vbCrLf)
+                    alertTxtB.AppendText(vbCrLf)
+                Next
+            End If
+            alertcount1 = alertcount
+        Catch ex As Exception
+            cityLbl.Text = "Update Failed: " & ex.Message
+        End Try
         Me.Cursor = Cursors.Arrow
     End Sub
 

@@ -48,10 +48,13 @@ Public Class ModelTabTests
         form.goBtn.PerformClick()
         Assert.Equal("Loading: http://www.nco.ncep.noaa.gov/pmb/nwprod/analysis/namer/nam/12/images/nam_pcp_036m.gif", form.ToolStripStatusLabel1.Text)
 
+        ' A new model clears the hours, and GFS needs its level too before Go.
         form.gfsRadio.Checked = True
+        Assert.False(form.goBtn.Enabled)
+        form.mdlCb.SelectedItem = "192"
+        Assert.False(form.goBtn.Enabled)
         form.uppRadio.Checked = True
         form.ooutcRadio.Checked = True
-        form.mdlCb.SelectedItem = "192"
         form.goBtn.PerformClick()
         Assert.Equal("Loading: http://www.nco.ncep.noaa.gov/pmb/nwprod/analysis/namer/gfs/00/images/gfs_sl8_192m.gif", form.ToolStripStatusLabel1.Text)
     End Sub

@@ -51,6 +51,19 @@ Public Class ZipLookupTests
         Assert.Equal("New York,NY", form.cityLbl.Text)
         Assert.Single(Text.RegularExpressions.Regex.Matches(form.alertTxtB.Text, "Alerts #1"))
         Assert.Single(Text.RegularExpressions.Regex.Matches(form.alertTxtB.Text, "Alerts #2"))
+
+        ' With the service out of reach the refresh says so, and the next one works again.
+        Dim service = WebRequest.DefaultWebProxy
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:1")
+        Try
+            Raise(form.Timer2, "OnTick", EventArgs.Empty)
+        Finally
+            WebRequest.DefaultWebProxy = service
+        End Try
+        Assert.StartsWith("Update Failed: ", form.cityLbl.Text)
+        Assert.Same(Cursors.Arrow, form.Cursor)
+        Raise(form.Timer2, "OnTick", EventArgs.Empty)
+        Assert.Equal("New York,NY", form.cityLbl.Text)
     End Sub
 
     <Fact>
