@@ -208,7 +208,7 @@ Public Class Weather_Model_Viewer
 
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uppRadio.CheckedChanged
+    Private Sub uppRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uppRadio.CheckedChanged
         ooutcRadio.Enabled = True
         o6Radio.Enabled = True
         l2Radio.Enabled = True
@@ -216,7 +216,7 @@ Public Class Weather_Model_Viewer
         goBtn.Enabled = mdlCb.SelectedIndex <> -1
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles surfaceRadio.CheckedChanged
+    Private Sub surfaceRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles surfaceRadio.CheckedChanged
         ooutcRadio.Enabled = True
         o6Radio.Enabled = True
         l2Radio.Enabled = True
@@ -224,7 +224,7 @@ Public Class Weather_Model_Viewer
         goBtn.Enabled = mdlCb.SelectedIndex <> -1
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zipBtn.Click
+    Private Sub zipBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zipBtn.Click
         alertTxtB.Text = ""
         update()
         Timer2.Start()
