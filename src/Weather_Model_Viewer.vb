@@ -226,7 +226,7 @@ Public Class Weather_Model_Viewer
 
     Private Sub zipBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zipBtn.Click
         alertTxtB.Text = ""
-        update()
+        updateWeather()
         Timer2.Start()
     End Sub
     ''' <summary>
@@ -234,7 +234,7 @@ Public Class Weather_Model_Viewer
     ''' appended, so each caller clears alertTxtB first or the listing would repeat. A lookup that
     ''' fails says so in cityLbl.
     ''' </summary>
-    Private Sub update()
+    Private Sub updateWeather()
 
         Me.Cursor = Cursors.WaitCursor
         Try
@@ -346,7 +346,7 @@ Public Class Weather_Model_Viewer
 
     Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         alertTxtB.Text = ""
-        update()
+        updateWeather()
     End Sub
 
     Private Sub Weather_Model_Viewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -360,11 +360,11 @@ Public Class Weather_Model_Viewer
         ' Settings are reloaded before Start_zip is read so the stored values are used.
         My.Settings.Reload()
         ' A saved start ZIP is loaded only when it has exactly five characters, the same length
-        ' update() requires.
+        ' updateWeather() requires.
         If My.Settings.Start_zip.Length = 5 Then
             zipTxt.Text = My.Settings.Start_zip
             alertTxtB.Text = ""
-            update()
+            updateWeather()
         End If
         favs.Items.Add(My.Settings.fav1)
         favs.Items.Add(My.Settings.fav2)
@@ -400,7 +400,7 @@ Public Class Weather_Model_Viewer
     Private Sub favs_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles favs.SelectedIndexChanged
         zipTxt.Text = favs.Text
         alertTxtB.Text = ""
-        update()
+        updateWeather()
 
     End Sub
 

@@ -1,8 +1,9 @@
-' Stand-in for the weather data service that update() in src/Weather_Model_Viewer.vb reads. It
-' can't be had here, so this small server answers the program's requests in its place: started
-' with a port, it takes them all when the program runs with http_proxy=http://127.0.0.1:PORT.
-' Its answers are built from locations.xml beside it, read again on each request; every other
-' path (camera, radar and condition-icon pictures) gets a blank picture.
+' Stand-in for the weather data service that updateWeather() in src/Weather_Model_Viewer.vb
+' reads. It can't be had here, so this small server answers the program's requests in its place:
+' started with a port, it takes them all when the program runs with
+' http_proxy=http://127.0.0.1:PORT. Its answers are built from locations.xml beside it, read again
+' on each request; every other path (camera, radar and condition-icon pictures) gets a blank
+' picture.
 Public Module WeatherStub
     Sub Main(ByVal args As String())
         Start(CInt(args(0)))
@@ -41,14 +42,14 @@ Public Module WeatherStub
         End While
     End Sub
 
-    ''' <summary>The document for one of the four requests of update(), or Nothing for a picture.</summary>
+    ''' <summary>The document for one of the four requests of updateWeather(), or Nothing for a picture.</summary>
     Private Function Answer(ByVal path As String, ByVal query As String) As XElement
         Dim locations = XElement.Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "locations.xml")).<location>
         Dim place = locations.Where(Function(l) l.@zip = query)
         Select Case path
             Case "/auto/wui/geo/GeoLookupXML/index.xml"
                 If Not place.Any() Then Return <location/>
-                ' update() reads the camera by child position: its place at 11, its city at 12
+                ' updateWeather() reads the camera by child position: its place at 11, its city at 12
                 ' and its picture at 22. The other positions are spare.
                 Dim camData = place.<cam>.FirstOrDefault()
                 Dim cam As XElement = Nothing
@@ -92,7 +93,7 @@ Public Module WeatherStub
                            <icon_url_name>.gif</icon_url_name>
                        </current_observation>
             Case "/auto/wui/geo/ForecastXML/index.xml"
-                ' update() asks by the "City,State" text it shows; forecastday child 2 is the title.
+                ' updateWeather() asks by the "City,State" text it shows; forecastday child 2 is the title.
                 Dim days = locations.First(Function(l) l.@city & "," & l.@state = query).<day>
                 Return <forecast>
                            <%= From d In days Select
@@ -104,7 +105,7 @@ Public Module WeatherStub
                                </forecastday> %>
                        </forecast>
             Case "/auto/wui/geo/AlertsXML/index.xml"
-                ' update() reads AlertItem children 1 to 4.
+                ' updateWeather() reads AlertItem children 1 to 4.
                 Return <alerts>
                            <%= From a In place.<alert> Select
                                <AlertItem>
