@@ -40,10 +40,10 @@ Partial Class Weather_Model_Viewer
         Me.gfsRadio = New System.Windows.Forms.RadioButton()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.timeLabel = New System.Windows.Forms.Label()
-        Me.i8Radio = New System.Windows.Forms.RadioButton()
-        Me.l2Radio = New System.Windows.Forms.RadioButton()
-        Me.o6Radio = New System.Windows.Forms.RadioButton()
-        Me.ooutcRadio = New System.Windows.Forms.RadioButton()
+        Me.utc18Radio = New System.Windows.Forms.RadioButton()
+        Me.utc12Radio = New System.Windows.Forms.RadioButton()
+        Me.utc06Radio = New System.Windows.Forms.RadioButton()
+        Me.utc00Radio = New System.Windows.Forms.RadioButton()
         Me.mdlCb = New System.Windows.Forms.ComboBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.goBtn = New System.Windows.Forms.Button()
@@ -230,10 +230,10 @@ Partial Class Weather_Model_Viewer
         Me.Panel2.BackColor = System.Drawing.SystemColors.ButtonShadow
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Panel2.Controls.Add(Me.timeLabel)
-        Me.Panel2.Controls.Add(Me.i8Radio)
-        Me.Panel2.Controls.Add(Me.l2Radio)
-        Me.Panel2.Controls.Add(Me.o6Radio)
-        Me.Panel2.Controls.Add(Me.ooutcRadio)
+        Me.Panel2.Controls.Add(Me.utc18Radio)
+        Me.Panel2.Controls.Add(Me.utc12Radio)
+        Me.Panel2.Controls.Add(Me.utc06Radio)
+        Me.Panel2.Controls.Add(Me.utc00Radio)
         Me.Panel2.Location = New System.Drawing.Point(391, 426)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(152, 68)
@@ -248,49 +248,49 @@ Partial Class Weather_Model_Viewer
         Me.timeLabel.TabIndex = 4
         Me.timeLabel.Text = "Time"
         '
-        'i8Radio
+        'utc18Radio
         '
-        Me.i8Radio.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.i8Radio.Enabled = False
-        Me.i8Radio.Location = New System.Drawing.Point(87, 48)
-        Me.i8Radio.Name = "i8Radio"
-        Me.i8Radio.Size = New System.Drawing.Size(62, 17)
-        Me.i8Radio.TabIndex = 3
-        Me.i8Radio.Text = "18 UTC"
-        Me.i8Radio.UseVisualStyleBackColor = True
+        Me.utc18Radio.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.utc18Radio.Enabled = False
+        Me.utc18Radio.Location = New System.Drawing.Point(87, 48)
+        Me.utc18Radio.Name = "utc18Radio"
+        Me.utc18Radio.Size = New System.Drawing.Size(62, 17)
+        Me.utc18Radio.TabIndex = 3
+        Me.utc18Radio.Text = "18 UTC"
+        Me.utc18Radio.UseVisualStyleBackColor = True
         '
-        'l2Radio
+        'utc12Radio
         '
-        Me.l2Radio.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.l2Radio.Enabled = False
-        Me.l2Radio.Location = New System.Drawing.Point(87, 25)
-        Me.l2Radio.Name = "l2Radio"
-        Me.l2Radio.Size = New System.Drawing.Size(62, 17)
-        Me.l2Radio.TabIndex = 2
-        Me.l2Radio.Text = "12 UTC"
-        Me.l2Radio.UseVisualStyleBackColor = True
+        Me.utc12Radio.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.utc12Radio.Enabled = False
+        Me.utc12Radio.Location = New System.Drawing.Point(87, 25)
+        Me.utc12Radio.Name = "utc12Radio"
+        Me.utc12Radio.Size = New System.Drawing.Size(62, 17)
+        Me.utc12Radio.TabIndex = 2
+        Me.utc12Radio.Text = "12 UTC"
+        Me.utc12Radio.UseVisualStyleBackColor = True
         '
-        'o6Radio
+        'utc06Radio
         '
-        Me.o6Radio.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.o6Radio.Enabled = False
-        Me.o6Radio.Location = New System.Drawing.Point(28, 48)
-        Me.o6Radio.Name = "o6Radio"
-        Me.o6Radio.Size = New System.Drawing.Size(62, 17)
-        Me.o6Radio.TabIndex = 1
-        Me.o6Radio.Text = "06 UTC"
-        Me.o6Radio.UseVisualStyleBackColor = True
+        Me.utc06Radio.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.utc06Radio.Enabled = False
+        Me.utc06Radio.Location = New System.Drawing.Point(28, 48)
+        Me.utc06Radio.Name = "utc06Radio"
+        Me.utc06Radio.Size = New System.Drawing.Size(62, 17)
+        Me.utc06Radio.TabIndex = 1
+        Me.utc06Radio.Text = "06 UTC"
+        Me.utc06Radio.UseVisualStyleBackColor = True
         '
-        'ooutcRadio
+        'utc00Radio
         '
-        Me.ooutcRadio.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.ooutcRadio.Enabled = False
-        Me.ooutcRadio.Location = New System.Drawing.Point(28, 25)
-        Me.ooutcRadio.Name = "ooutcRadio"
-        Me.ooutcRadio.Size = New System.Drawing.Size(62, 17)
-        Me.ooutcRadio.TabIndex = 0
-        Me.ooutcRadio.Text = "00 UTC"
-        Me.ooutcRadio.UseVisualStyleBackColor = True
+        Me.utc00Radio.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.utc00Radio.Enabled = False
+        Me.utc00Radio.Location = New System.Drawing.Point(28, 25)
+        Me.utc00Radio.Name = "utc00Radio"
+        Me.utc00Radio.Size = New System.Drawing.Size(62, 17)
+        Me.utc00Radio.TabIndex = 0
+        Me.utc00Radio.Text = "00 UTC"
+        Me.utc00Radio.UseVisualStyleBackColor = True
         '
         'mdlCb
         '
@@ -897,10 +897,10 @@ Partial Class Weather_Model_Viewer
     Friend WithEvents gfsRadio As System.Windows.Forms.RadioButton
     Friend WithEvents lblType As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents i8Radio As System.Windows.Forms.RadioButton
-    Friend WithEvents l2Radio As System.Windows.Forms.RadioButton
-    Friend WithEvents o6Radio As System.Windows.Forms.RadioButton
-    Friend WithEvents ooutcRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents utc18Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents utc12Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents utc06Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents utc00Radio As System.Windows.Forms.RadioButton
     Friend WithEvents timeLabel As System.Windows.Forms.Label
     Friend WithEvents mdlCb As System.Windows.Forms.ComboBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

@@ -7,10 +7,10 @@ Public Class Weather_Model_Viewer
         ' GFS needs Surface or Upper Air picked first, so the run-time choices stay disabled until
         ' one of those handlers enables them.
         If gfsRadio.Checked Then
-            ooutcRadio.Enabled = False
-            o6Radio.Enabled = False
-            l2Radio.Enabled = False
-            i8Radio.Enabled = False
+            utc00Radio.Enabled = False
+            utc06Radio.Enabled = False
+            utc12Radio.Enabled = False
+            utc18Radio.Enabled = False
             Panel3.Visible = True
         End If
         ' This runs on both check and uncheck, and the list is cleared before it is filled so
@@ -40,10 +40,10 @@ Public Class Weather_Model_Viewer
     Private Sub namRadio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles namRadio.CheckedChanged
         If namRadio.Checked Then
             Panel3.Visible = False
-            ooutcRadio.Enabled = True
-            o6Radio.Enabled = True
-            l2Radio.Enabled = True
-            i8Radio.Enabled = True
+            utc00Radio.Enabled = True
+            utc06Radio.Enabled = True
+            utc12Radio.Enabled = True
+            utc18Radio.Enabled = True
         End If
         mdlCb.Items.Clear()
         goBtn.Enabled = False
@@ -67,8 +67,8 @@ Public Class Weather_Model_Viewer
         End While
     End Sub
 
-    Private Sub ooutcRadio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ooutcRadio.CheckedChanged
-        If ooutcRadio.Checked = True Then
+    Private Sub utc00Radio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles utc00Radio.CheckedChanged
+        If utc00Radio.Checked = True Then
 
             ' Picking a run time unlocks the hour list, which in turn unlocks Go, so a request is
             ' only built after model, time and hour have been chosen.
@@ -76,22 +76,22 @@ Public Class Weather_Model_Viewer
         End If
     End Sub
 
-    Private Sub o6Radio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles o6Radio.CheckedChanged
-        If o6Radio.Checked = True Then
+    Private Sub utc06Radio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles utc06Radio.CheckedChanged
+        If utc06Radio.Checked = True Then
 
             mdlCb.Enabled = True
         End If
     End Sub
 
-    Private Sub l2Radio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles l2Radio.CheckedChanged
-        If l2Radio.Checked = True Then
+    Private Sub utc12Radio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles utc12Radio.CheckedChanged
+        If utc12Radio.Checked = True Then
 
             mdlCb.Enabled = True
         End If
     End Sub
 
-    Private Sub i8Radio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles i8Radio.CheckedChanged
-        If i8Radio.Checked = True Then
+    Private Sub utc18Radio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles utc18Radio.CheckedChanged
+        If utc18Radio.Checked = True Then
 
             mdlCb.Enabled = True
         End If
@@ -121,16 +121,16 @@ Public Class Weather_Model_Viewer
                 type = "gfs_pcp_"
             End If
         End If
-        If ooutcRadio.Checked Then
+        If utc00Radio.Checked Then
             utc = "00"
         End If
-        If o6Radio.Checked Then
+        If utc06Radio.Checked Then
             utc = "06"
         End If
-        If l2Radio.Checked Then
+        If utc12Radio.Checked Then
             utc = "12"
         End If
-        If i8Radio.Checked Then
+        If utc18Radio.Checked Then
             utc = "18"
         End If
 
@@ -209,18 +209,18 @@ Public Class Weather_Model_Viewer
     End Sub
 
     Private Sub uppRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uppRadio.CheckedChanged
-        ooutcRadio.Enabled = True
-        o6Radio.Enabled = True
-        l2Radio.Enabled = True
-        i8Radio.Enabled = True
+        utc00Radio.Enabled = True
+        utc06Radio.Enabled = True
+        utc12Radio.Enabled = True
+        utc18Radio.Enabled = True
         goBtn.Enabled = mdlCb.SelectedIndex <> -1
     End Sub
 
     Private Sub surfaceRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles surfaceRadio.CheckedChanged
-        ooutcRadio.Enabled = True
-        o6Radio.Enabled = True
-        l2Radio.Enabled = True
-        i8Radio.Enabled = True
+        utc00Radio.Enabled = True
+        utc06Radio.Enabled = True
+        utc12Radio.Enabled = True
+        utc18Radio.Enabled = True
         goBtn.Enabled = mdlCb.SelectedIndex <> -1
     End Sub
 

@@ -17,9 +17,9 @@ Public Class ModelTabTests
         Dim form = Open()
         form.gfsRadio.Checked = True
         Assert.True(form.Panel3.Visible)
-        Assert.False(form.ooutcRadio.Enabled)
+        Assert.False(form.utc00Radio.Enabled)
         form.surfaceRadio.Checked = True
-        Assert.True(form.ooutcRadio.Enabled And form.o6Radio.Enabled And form.l2Radio.Enabled And form.i8Radio.Enabled)
+        Assert.True(form.utc00Radio.Enabled And form.utc06Radio.Enabled And form.utc12Radio.Enabled And form.utc18Radio.Enabled)
         Dim hours = form.mdlCb.Items.Cast(Of String)().ToList()
         Assert.Equal(48, hours.Count)
         Assert.Equal({"000", "006", "066", "180", "192", "384"}, {hours(0), hours(1), hours(11), hours(30), hours(31), hours(47)})
@@ -31,7 +31,7 @@ Public Class ModelTabTests
         form.gfsRadio.Checked = True
         form.namRadio.Checked = True
         Assert.False(form.Panel3.Visible)
-        Assert.True(form.ooutcRadio.Enabled And form.o6Radio.Enabled And form.l2Radio.Enabled And form.i8Radio.Enabled)
+        Assert.True(form.utc00Radio.Enabled And form.utc06Radio.Enabled And form.utc12Radio.Enabled And form.utc18Radio.Enabled)
         Dim hours = form.mdlCb.Items.Cast(Of String)().ToList()
         Assert.Equal(15, hours.Count)
         Assert.Equal("000", hours(0))
@@ -43,7 +43,7 @@ Public Class ModelTabTests
         Dim form = Open()
         form.namRadio.Checked = True
         Assert.False(form.mdlCb.Enabled)
-        form.l2Radio.Checked = True
+        form.utc12Radio.Checked = True
         form.mdlCb.SelectedItem = "036"
         form.goBtn.PerformClick()
         Assert.Equal("Loading: http://www.nco.ncep.noaa.gov/pmb/nwprod/analysis/namer/nam/12/images/nam_pcp_036m.gif", form.ToolStripStatusLabel1.Text)
@@ -54,7 +54,7 @@ Public Class ModelTabTests
         form.mdlCb.SelectedItem = "192"
         Assert.False(form.goBtn.Enabled)
         form.uppRadio.Checked = True
-        form.ooutcRadio.Checked = True
+        form.utc00Radio.Checked = True
         form.goBtn.PerformClick()
         Assert.Equal("Loading: http://www.nco.ncep.noaa.gov/pmb/nwprod/analysis/namer/gfs/00/images/gfs_sl8_192m.gif", form.ToolStripStatusLabel1.Text)
     End Sub
