@@ -1,6 +1,6 @@
 Imports System.Xml
 Public Class Weather_Model_Viewer
-    Dim alertcount1 As Integer
+    Dim lastAlertCount As Integer
     Dim dat As Date
 
     Private Sub gfsRadio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gfsRadio.CheckedChanged
@@ -305,9 +305,9 @@ Public Class Weather_Model_Viewer
             Dim alertcount As Integer = alertitems.Count
             lblCount.Text = alertcount
             If alertcount <> 0 Then
-                ' alertcount1 holds the count of the previous refresh, so sound and balloon fire
+                ' lastAlertCount holds the count of the previous refresh, so sound and balloon fire
                 ' whenever the count rises: counts of 2, then 1, then 2 notify twice.
-                If alertcount > alertcount1 Then
+                If alertcount > lastAlertCount Then
 
                     If My.Settings.Noise = True Then
                         Dim mysnd As New System.Media.SoundPlayer
@@ -337,7 +337,7 @@ Public Class Weather_Model_Viewer
                     alertTxtB.AppendText(vbCrLf)
                 Next
             End If
-            alertcount1 = alertcount
+            lastAlertCount = alertcount
         Catch ex As Exception
             cityLbl.Text = "Update Failed: " & ex.Message
         End Try
@@ -354,7 +354,7 @@ Public Class Weather_Model_Viewer
         ' here.
         Timer2.Interval = 300000
 
-        alertcount1 = 0
+        lastAlertCount = 0
         trayIcon.Visible = True
 
         ' Settings are reloaded before Start_zip is read so the stored values are used.
