@@ -145,8 +145,7 @@ Public Class Weather_Model_Viewer
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Shows UTC because model runs are named by UTC hour.
-        Dim dt As Date = DateTime.UtcNow
-        lblUTC.Text = dt.ToString()
+        lblUTC.Text = DateTime.UtcNow.ToString()
 
 
     End Sub
@@ -163,9 +162,7 @@ Public Class Weather_Model_Viewer
     End Sub
 
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
-        Dim tpage As TabPage
-        tpage = TabControl1.SelectedTab
-        If tpage.Name = TabPage1.Name Then
+        If TabControl1.SelectedTab.Name = TabPage1.Name Then
             PrintToolStripMenuItem.Enabled = True
             WebBrowser1.ShowPrintDialog()
 
@@ -259,15 +256,13 @@ Public Class Weather_Model_Viewer
                     ' The camera fields are read by child position (11, 12 and 22), not by name, so
                     ' any change in the order of elements in the feed shifts what is shown.
                     camcityLbl.Text = cams(0).ChildNodes(11).InnerText & " " & cams(0).ChildNodes(12).InnerText
-                    Dim camUrl As String = cams(0).ChildNodes(22).InnerText
-                    PictureBox1.ImageLocation = camUrl
+                    PictureBox1.ImageLocation = cams(0).ChildNodes(22).InnerText
                 Else
                     camcityLbl.Text = "There is No camera for this location"
                 End If
                 Dim radar As XmlNodeList = locDoc.GetElementsByTagName("radar")
                 If radar.Count <> 0 Then
-                    Dim radarUrl As String = radar(0).ChildNodes(0).InnerText
-                    radarPic.ImageLocation = radarUrl
+                    radarPic.ImageLocation = radar(0).ChildNodes(0).InnerText
                 End If
                 cities = locDoc.GetElementsByTagName("airport")
                 If cities.Count <> 0 Then
